@@ -181,7 +181,7 @@ Partial Class frmSetup
         '
         'txtWidth
         '
-        Me.txtWidth.AllowedContent = WindowsControlLibrary1.MyTextBox.AllowedContentTypes.Numbers
+        Me.txtWidth.AllowedContent = WindowsControlLibrary1.MyTextBox.AllowedContentTypes.Numeric
         Me.txtWidth.AllowOnce = Nothing
         Me.txtWidth.CustomCharacters = Nothing
         Me.txtWidth.Location = New System.Drawing.Point(288, 124)
@@ -202,7 +202,7 @@ Partial Class frmSetup
         '
         'txtHeight
         '
-        Me.txtHeight.AllowedContent = WindowsControlLibrary1.MyTextBox.AllowedContentTypes.Numbers
+        Me.txtHeight.AllowedContent = WindowsControlLibrary1.MyTextBox.AllowedContentTypes.Numeric
         Me.txtHeight.AllowOnce = Nothing
         Me.txtHeight.CustomCharacters = Nothing
         Me.txtHeight.Location = New System.Drawing.Point(101, 124)
@@ -213,7 +213,7 @@ Partial Class frmSetup
         '
         'txtTop
         '
-        Me.txtTop.AllowedContent = WindowsControlLibrary1.MyTextBox.AllowedContentTypes.Numbers
+        Me.txtTop.AllowedContent = WindowsControlLibrary1.MyTextBox.AllowedContentTypes.Numeric
         Me.txtTop.AllowOnce = Nothing
         Me.txtTop.CustomCharacters = Nothing
         Me.txtTop.Location = New System.Drawing.Point(288, 92)
@@ -224,7 +224,7 @@ Partial Class frmSetup
         '
         'txtLeft
         '
-        Me.txtLeft.AllowedContent = WindowsControlLibrary1.MyTextBox.AllowedContentTypes.Numbers
+        Me.txtLeft.AllowedContent = WindowsControlLibrary1.MyTextBox.AllowedContentTypes.Numeric
         Me.txtLeft.AllowOnce = Nothing
         Me.txtLeft.CustomCharacters = Nothing
         Me.txtLeft.Location = New System.Drawing.Point(101, 95)

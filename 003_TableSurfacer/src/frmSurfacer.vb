@@ -47,7 +47,7 @@ Friend Class frmSurfacer
         Dim test3 As Integer
         Dim mycommand As String
 
-        mycommand = PAthString & "\DranoRex 3\SBedit.EXE " & My.Application.Info.DirectoryPath & "\surfacerFAQ.txt"
+        mycommand = PAthString & "/DranoRex 3/SBedit.EXE " & My.Application.Info.DirectoryPath & "/surfacerFAQ.txt"
 
         ' Style 3 opens the editor maximized with focus. The returned process ID is not used.
         test3 = Shell(mycommand, 3)

@@ -9,7 +9,7 @@ Module modUtils
     ''' </summary>
     Public Sub getFileOpen() ' the sub that generates the dialog box and obtains the path location for the files
         Dim result As Integer
-        ' Stays 1 on a normal return and becomes -1 only if an error reaches catchres.
+        ' Stays 1 on a normal return and becomes -1 when the dialog is cancelled or an error reaches catchres.
         CAncelled = 1 'a ruse to figure out if the user cancelled the Dialog window.
         On Error GoTo catchres
 Trynewfile:
@@ -17,7 +17,7 @@ Trynewfile:
         frmSurfacer.comdlgGetNameSave.Filter = " DranoRex (*.sbp)|*.sbp"
         frmSurfacer.comdlgGetNameSave.InitialDirectory = "C:\sbparts"
         frmSurfacer.comdlgGetNameSave.FileName = "surface_top"
-        frmSurfacer.comdlgGetNameSave.ShowDialog()
+        If frmSurfacer.comdlgGetNameSave.ShowDialog() = DialogResult.Cancel Then GoTo catchres
         SAveTo = frmSurfacer.comdlgGetNameSave.FileName
         Dim fileex As String
         ' Dir returns an empty string when nothing matches, so any other result means the file
@@ -153,7 +153,7 @@ catchres:
         Dim ShellNumber As Integer, cmdLine As String
 
         ' The program path is quoted because the folder name contains a space.
-        cmdLine = Chr(34) & PAthString & "\DranoRex 3\SB3.EXE" & Chr(34) & " " & SAveTo & ",,5,,0,0"
+        cmdLine = Chr(34) & PAthString & "/DranoRex 3/SB3.EXE" & Chr(34) & " " & SAveTo & ",,5,,0,0"
         ' Style 2 starts the program minimized with focus, and Wait=False returns at once.
         ShellNumber = Shell(cmdLine, 2, False)
 
@@ -193,9 +193,9 @@ catchres:
     Public Sub FindPath()
         PAthString = GetSetting("DranoRex", "UserData", "uAppPath", "")
 
-        ' SendShell appends "\DranoRex 3\SB3.EXE" itself, so this folder is removed from the stored
+        ' SendShell appends "/DranoRex 3/SB3.EXE" itself, so this folder is removed from the stored
         ' path.
-        PAthString = PAthString.Replace("\DranoRex 3", "")
+        PAthString = PAthString.Replace(IO.Path.DirectorySeparatorChar & "DranoRex 3", "")
 
     End Sub
 End Module

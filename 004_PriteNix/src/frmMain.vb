@@ -13,7 +13,7 @@ Public Class frmMain
     End Sub
     Private Sub Start()
         Try
-            Dim PSI As New ProcessStartInfo(Application.StartupPath & "\DranoRexControllerInstaller.exe")
+            Dim PSI As New ProcessStartInfo(Application.StartupPath & "/DranoRexControllerInstaller.exe")
             PSI.Arguments = "-SB_install"
             PSI.WindowStyle = ProcessWindowStyle.Normal
             If System.Environment.OSVersion.Version.Major >= 6 Then
