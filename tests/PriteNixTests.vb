@@ -10,11 +10,11 @@ Public Class PriteNixTests
         For Each root As String In {"SOFTWARE\", "SOFTWARE\Wow6432Node\"}
             Registry.LocalMachine.CreateSubKey(root & DriverKey).SetValue("InstallDirectory", installDirectory)
         Next
-        MessageBoxes.AnswerWith(DialogResult.OK)
+        Ui.AnswerWith(DialogResult.OK)
         Dim form As New PriteNix.frmMain()
         GetType(PriteNix.frmMain).GetMethod("DidInstall", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, Nothing)
         form.Dispose()
-        Return MessageBoxes.Texts.Single()
+        Return Ui.Texts.Single()
     End Function
 
     <Fact>

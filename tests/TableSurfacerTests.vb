@@ -39,16 +39,16 @@ Public Class TableSurfacerTests
         CheckOverlap()
         Assert.Equal("50", Form.txtOverlap.Text)
 
-        MessageBoxes.AnswerWith(DialogResult.OK)
+        Ui.AnswerWith(DialogResult.OK)
         Form.txtOverlap.Text = "150"
         CheckOverlap()
         Assert.Equal("10", Form.txtOverlap.Text)
         Form.txtOverlap.Text = "-5"
         CheckOverlap()
         Assert.Equal("10", Form.txtOverlap.Text)
-        Assert.Equal(2, MessageBoxes.Texts.Count)
-        Assert.StartsWith("The overlap value can't be more than 99%", MessageBoxes.Texts(0))
-        Assert.StartsWith("The overlap value must be at least 0", MessageBoxes.Texts(1))
+        Assert.Equal(2, Ui.Texts.Count)
+        Assert.StartsWith("The overlap value can't be more than 99%", Ui.Texts(0))
+        Assert.StartsWith("The overlap value must be at least 0", Ui.Texts(1))
     End Sub
 
     <Fact>
