@@ -370,7 +370,7 @@ Public Class frmSetup
     Private Sub btnRemoveForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveForm.Click
         cForm.Visible = False
         FormCount -= 1
-        Dim csvFile As String = Application.CommonAppDataPath & "\" & cForm.Name & ".csv"
+        Dim csvFile As String = Application.CommonAppDataPath & "/" & cForm.Name & ".csv"
         If File.Exists(csvFile) Then
             File.Delete(csvFile)
         End If
@@ -384,7 +384,7 @@ Public Class frmSetup
         SaveForms()
     End Sub
 
-    Private Sub SaveForms()
+    Public Sub SaveForms()
         If isLoaded = False Then Exit Sub
         Dim f As frmMain
         Dim fromNames As String = ""
@@ -448,7 +448,7 @@ Public Class frmSetup
     End Sub
 
     Private Sub chkUseScript_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkUseScript.CheckedChanged
-        Select Case -chkUseScript.Checked
+        Select Case chkUseScript.Checked
             Case False : XMLWriteSettings("Scripting", "UseScript", 0, "", "")
             Case True : XMLWriteSettings("Scripting", "UseScript", 1, "", "")
         End Select

@@ -95,8 +95,8 @@ Public Class frmsbStartMethods
 
     Private Sub btnTestShell_Click(sender As System.Object, e As System.EventArgs) Handles btnTestShell.Click
         Dim exeName As String
-        exeName = GetSetting("DranoRex", "UserData", "uAppPath", "") & "\sb3.exe "
-        If FileIO.FileSystem.FileExists(exeName) Then
+        exeName = GetSetting("DranoRex", "UserData", "uAppPath", "") & "/SB3.EXE "
+        If FileIO.FileSystem.FileExists(RTrim(exeName)) Then
             Shell(exeName & Me.txtTestCommandLine.Text, AppWinStyle.MinimizedFocus, False)
         Else
             MessageBox.Show("SB3 was not found " & exeName)
