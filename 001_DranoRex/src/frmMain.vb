@@ -22,7 +22,11 @@ Public Class frmMain
         FormCount += 1
     End Sub
 
-    Private Sub frmMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    ''' <summary>
+    ''' The form that is activated becomes the one that the setup window works on. Shown does the
+    ''' same where no window manager reports the activation of a new form.
+    ''' </summary>
+    Private Sub frmMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.Shown
         cForm = Me
         Dim setup As frmSetup = OpenSetup()
         If setup Is Nothing Then Exit Sub
@@ -35,10 +39,6 @@ Public Class frmMain
 
     Private Sub frmMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         If isAutoArrange Then AutoSizeButtons()
-    End Sub
-
-    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        SaveButtons()
     End Sub
 
     ''' <summary>The setup window when it is open, else Nothing.</summary>

@@ -20,6 +20,7 @@ Public Class frmStartUp
             Dim f As New frmMain
             f.Name = name
             f.ButtonFile = name & ".csv"
+            f.StartPosition = FormStartPosition.Manual
             f.Top = XMLReadSetting(name, "Top", f.Top, formsINI, "")
             f.Left = XMLReadSetting(name, "Left", f.Left, formsINI, "")
             f.Width = XMLReadSetting(name, "Width", f.Width, formsINI, "")
@@ -36,8 +37,11 @@ Public Class frmStartUp
     End Sub
 
     Private Sub frmStartUp_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If Application.OpenForms.OfType(Of frmSetup)().Any() Then frmSetup.SaveForms()
-        For Each f As frmMain In Application.OpenForms.OfType(Of frmMain)().ToList()
+        If Application.OpenForms.OfType(Of frmSetup)().Any() Then
+            frmSetup.SaveForms()
+            frmSetup.Close()
+        End If
+        For Each f As frmMain In Application.OpenForms.OfType(Of frmMain)().Where(Function(form) form.Visible).ToList()
             f.SaveButtons()
         Next
     End Sub
