@@ -1,5 +1,4 @@
 Imports System.IO
-Imports Microsoft.VisualBasic.FileIO
 
 ''' <summary>
 ''' A form of buttons, each starting a part file in SB3. Its name ("Button1", "Button2"...) names
@@ -144,16 +143,9 @@ Public Class frmMain
         arrbtn.Clear()
         btn = Nothing
         btnIndex = -1
-        Dim file As String = Path.Combine(ButtonFolder(), ButtonFile)
-        If Not System.IO.File.Exists(file) Then Exit Sub
-        Using parser As New TextFieldParser(file)
-            parser.SetDelimiters(",")
-            parser.HasFieldsEnclosedInQuotes = True
-            While Not parser.EndOfData
-                Dim v As String() = parser.ReadFields()
-                AddButton(v(0), v(1), v(2), v(3), v(4), v(5), v(6), v(7), v(8), v(9), v(10))
-            End While
-        End Using
+        For Each v As String() In ReadCsv(Path.Combine(ButtonFolder(), ButtonFile))
+            AddButton(v(0), v(1), v(2), v(3), v(4), v(5), v(6), v(7), v(8), v(9), v(10))
+        Next
     End Sub
 
 End Class

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports Microsoft.VisualBasic.FileIO
 
 ''' <summary>
 ''' Hands part files to SB3, the DranoRex control software, and looks up scanned part numbers.
@@ -30,19 +29,12 @@ Module modSB3
 
     ''' <summary>The row of the barcode list that holds the part number, or Nothing.</summary>
     Public Function FindPart(ByVal partNumber As String) As clsScan
-        Dim file As String = Path.Combine(XMLReadSetting("Barcode_Loc", "txtBarCodeLoc", Application.CommonAppDataPath, "", ""), BarcodeFile)
-        If Not System.IO.File.Exists(file) Then Return Nothing
-        Using parser As New TextFieldParser(file)
-            parser.SetDelimiters(",")
-            parser.HasFieldsEnclosedInQuotes = True
-            While Not parser.EndOfData
-                Dim v As String() = parser.ReadFields()
-                If v(0) = partNumber Then
-                    Return New clsScan With {.Part_Number = v(0), .File_Location = v(1), .File_Description = v(2),
-                                             .SB_Open = v(3), .Sb_Close = v(4), .Sb_Display = v(5)}
-                End If
-            End While
-        End Using
+        For Each v As String() In ReadCsv(Path.Combine(XMLReadSetting("Barcode_Loc", "txtBarCodeLoc", Application.CommonAppDataPath, "", ""), BarcodeFile))
+            If v(0) = partNumber Then
+                Return New clsScan With {.Part_Number = v(0), .File_Location = v(1), .File_Description = v(2),
+                                         .SB_Open = v(3), .Sb_Close = v(4), .Sb_Display = v(5)}
+            End If
+        Next
         Return Nothing
     End Function
 

@@ -56,4 +56,18 @@ Module modSettings
         doc.Save(file)
     End Sub
 
+    ''' <summary>The rows of a comma-separated file, fields in quotes where they hold a comma; none when there is no file.</summary>
+    Public Function ReadCsv(ByVal file As String) As List(Of String())
+        Dim rows As New List(Of String())
+        If Not System.IO.File.Exists(file) Then Return rows
+        Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(file)
+            parser.SetDelimiters(",")
+            parser.HasFieldsEnclosedInQuotes = True
+            While Not parser.EndOfData
+                rows.Add(parser.ReadFields())
+            End While
+        End Using
+        Return rows
+    End Function
+
 End Module

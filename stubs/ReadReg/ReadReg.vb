@@ -4,7 +4,9 @@
 ' one value for each property below, named as the property: Input_1 to Input_12 and Outputs_1 to
 ' Outputs_12 (1 or 0), the STatus_ flags (True or False, or 1 or 0), Location1 to Location6 and
 ' Analog1, Analog2 (numbers). A value not written reads as 0. Send_Command writes the command line
-' to the value "Command" of the same section, where SB3 reads it.
+' to the value "Command" of the same section, where SB3 reads it. To try it, set a value by hand
+' while a program runs, for example with Mono's csharp shell:
+'   csharp -r:Microsoft.VisualBasic -e 'Microsoft.VisualBasic.Interaction.SaveSetting("DranoRex", "Controller", "Input_1", "1");'
 Public Class ReadReg
 
     Private Const App As String = "DranoRex"
