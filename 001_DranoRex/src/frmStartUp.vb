@@ -14,7 +14,9 @@ Public Class frmStartUp
         AddHandler SBregRead.Outputs_Changed, AddressOf SBStatus_Changed
         SBregRead.Timer_Enable = True
 
-        Dim fromNames As String = XMLReadSetting("Button_config", "FromNames", "Button1|", "", "")
+        Dim fromNames As String = XMLReadSetting("Button_config", "FromNames", "", "", "")
+        If fromNames = "" Then fromNames = "Button1|"
+        Dim first As frmMain = Nothing
         For Each name As String In fromNames.Split("|"c)
             If name = "" Then Continue For
             Dim f As New frmMain
@@ -30,8 +32,9 @@ Public Class frmStartUp
             f.Text = XMLReadSetting(name, "Caption", name, formsINI, "")
             f.LoadButtons()
             f.Show()
-            If cForm Is Nothing Then cForm = f
+            If first Is Nothing Then first = f
         Next
+        cForm = first
 
         If Not isSetUp Then frmSetup.Show()
     End Sub
