@@ -94,13 +94,7 @@ Public Class frmsbStartMethods
     End Sub
 
     Private Sub btnTestShell_Click(sender As System.Object, e As System.EventArgs) Handles btnTestShell.Click
-        Dim exeName As String
-        exeName = GetSetting("DranoRex", "UserData", "uAppPath", "") & "/SB3.EXE "
-        If FileIO.FileSystem.FileExists(RTrim(exeName)) Then
-            Shell(exeName & Me.txtTestCommandLine.Text, AppWinStyle.MinimizedFocus, False)
-        Else
-            MessageBox.Show("SB3 was not found " & exeName)
-        End If
+        StartSB3(Me.txtTestCommandLine.Text)
 
     End Sub
 

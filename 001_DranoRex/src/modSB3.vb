@@ -17,7 +17,7 @@ Module modSB3
         Return file & ",," & (openMethod + 1) & ",," & closeMethod & "," & displayMethod
     End Function
 
-    ''' <summary>Starts SB3 from the folder that its install recorded, as frmsbStartMethods' test does.</summary>
+    ''' <summary>Starts SB3 from the folder that its install recorded (uAppPath), or says that it was not found.</summary>
     Public Sub StartSB3(ByVal commandLine As String)
         Dim exeName As String = GetSetting("DranoRex", "UserData", "uAppPath", "") & "/SB3.EXE"
         If FileIO.FileSystem.FileExists(exeName) Then
