@@ -29,6 +29,7 @@ Public Class frmMain
                 ' Keeps the message loop alive while waiting.
                 Application.DoEvents()
             End While
+            PC.Dispose()
 
 
         Catch ex As Exception
@@ -41,18 +42,23 @@ Public Class frmMain
             Dim KeyValue1 As String
             Dim KeyValue2 As String
 
-            Key32 = Registry.LocalMachine.OpenSubKey("SOFTWARE\Silicon Laboratories, Inc.\Silicon Laboratories Driver Installations\VCP CP210x Cardinal\SBBUCOMM&10C4&83C4", True)
+            Key32 = Registry.LocalMachine.OpenSubKey("SOFTWARE\Silicon Laboratories, Inc.\Silicon Laboratories Driver Installations\VCP CP210x Cardinal\SBBUCOMM&10C4&83C4")
 
-            ' A missing key makes OpenSubKey return Nothing, so this throws and the Catch ends
-            ' without any message.
-            KeyValue1 = Key32.GetValue("InstallDirectory", "")
-            Key32.Close()
-            Key32 = Registry.LocalMachine.OpenSubKey("SOFTWARE\Wow6432Node\Silicon Laboratories, Inc.\Silicon Laboratories Driver Installations\VCP CP210x Cardinal\SBBUCOMM&10C4&83C4", True)
+            ' A missing key makes OpenSubKey return Nothing; its value then stays empty.
+            If Key32 IsNot Nothing Then
+                KeyValue1 = Key32.GetValue("InstallDirectory", "")
+                Key32.Close()
+            End If
+            Key32 = Registry.LocalMachine.OpenSubKey("SOFTWARE\Wow6432Node\Silicon Laboratories, Inc.\Silicon Laboratories Driver Installations\VCP CP210x Cardinal\SBBUCOMM&10C4&83C4")
 
-            KeyValue2 = Key32.GetValue("InstallDirectory", "")
-            Key32.Close()
+            ' 32-bit Windows has no Wow6432Node key.
+            If Key32 IsNot Nothing Then
+                KeyValue2 = Key32.GetValue("InstallDirectory", "")
+                Key32.Close()
+            End If
 
-            If KeyValue1 <> "-SB_install" Then
+            ' The install recorded its install directory in the one view or the other.
+            If KeyValue1 = "" And KeyValue2 = "" Then
                 MessageBox.Show("There may be an issue with the USB driver install." & vbCrLf & _
                                 "A PDF document will open to explain the issue you may have.")
 
