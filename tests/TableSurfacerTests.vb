@@ -31,6 +31,24 @@ Public Class TableSurfacerTests
         text = MakeFile(Form.optCorner2, Form.optCounter)
         Assert.Contains("' starts cutting with the bit at the 96,48 point on the table", text)
         Assert.Contains(" CR,96, 48, T, -1, 2,-0.03,1,2,1" & vbCrLf, text)
+
+        ' A locale with a decimal comma writes the same commands.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            text = MakeFile(Form.optCorner4, Form.optClockwise)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Contains(" VC,1.25,,,,, 15" & vbCrLf, text)
+        Assert.Contains(" CR,96, 48, T, 1, 4,-0.03,1,2,1" & vbCrLf, text)
+    End Sub
+
+    <Fact>
+    Public Sub CancelledSaveDialogChoosesNoFile()
+        Ui.AnswerWith(DialogResult.Cancel)
+        getFileOpen()
+        Assert.Equal(-1S, modProgVar.CAncelled)
     End Sub
 
     <Fact>

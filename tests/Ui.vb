@@ -4,8 +4,8 @@ Imports System.Reflection
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs the windows' messages while a test waits, answers the message boxes that the programs show,
-''' and keeps their texts.
+''' Runs the windows' messages while a test waits, answers the message boxes and file dialogs that
+''' the programs show, and keeps the message boxes' texts.
 ''' </summary>
 Friend Module Ui
 
@@ -13,7 +13,7 @@ Friend Module Ui
     Private _answer As DialogResult
     Private _clock As Timer
 
-    ''' <summary>From now on, on this thread, each message box is answered with the given button.</summary>
+    ''' <summary>From now on, on this thread, each message box or file dialog is answered with the given button.</summary>
     Public Sub AnswerWith(ByVal button As DialogResult)
         Texts.Clear()
         _answer = button
@@ -36,8 +36,8 @@ Friend Module Ui
 
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms
-            If f.GetType().Name = "MessageBoxForm" Then
-                Texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+            If f.Modal Then
+                If f.GetType().Name = "MessageBoxForm" Then Texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = _answer
                 Exit For
             End If

@@ -77,6 +77,7 @@ Friend Class frmSurfacer
     End Sub
 
     Private Sub tmrOverlap_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tmrOverlap.Tick
+        tmrOverlap.Enabled = False
         Call CheckOverlap()
     End Sub
 

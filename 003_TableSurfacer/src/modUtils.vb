@@ -128,10 +128,10 @@ catchres:
         PrintLine(1, " M3,0,0,1") 'moves Z to 0,then gets the job running
         PrintLine(1, " SO,1,1") 'turns the spindle on
         PrintLine(1, " Pause 2") 'wait two seconds to let it come up to speed if necessary.
-        PrintLine(1, " VC," & bitsize & ",,,,, " & overlap)
+        PrintLine(1, " VC," & bitsize.ToString(Globalization.CultureInfo.InvariantCulture) & ",,,,, " & overlap.ToString(Globalization.CultureInfo.InvariantCulture))
         ' The corner code (1 to 4) and the direction (+1 or -1) come from the option buttons
-        ' above.
-        PrintLine(1, " CR," & tablex & ", " & tabley & ", T, " & clockwise & ", " & startcorner & "," & cutdepth & ",1,2,1")
+        ' above. The numbers take a decimal point whatever the machine's locale.
+        PrintLine(1, " CR," & tablex.ToString(Globalization.CultureInfo.InvariantCulture) & ", " & tabley.ToString(Globalization.CultureInfo.InvariantCulture) & ", T, " & clockwise & ", " & startcorner & "," & cutdepth.ToString(Globalization.CultureInfo.InvariantCulture) & ",1,2,1")
         PrintLine(1, " SO,1,0") 'turn off the spindle
         ' Without this END, the run would fall through into the Runc2 block after cutting.
         PrintLine(1, " END") 'end the file
