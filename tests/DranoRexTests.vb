@@ -114,6 +114,21 @@ Public Class DranoRexTests
     End Sub
 
     <Fact>
+    Public Sub ScriptChoiceIsSavedAndACancelledBrowseKeepsTheScript()
+        NewButtonForm("Button1").Show()
+        XMLWriteSettings("Scripting", "ScriptFile", "/scripts/run.vbs", "", "")
+        Dim setup As New frmSetup()
+        setup.Show()
+        setup.chkUseScript.Checked = True
+        Assert.Equal("1", XMLReadSetting("Scripting", "UseScript", 0, "", ""))
+
+        Ui.AnswerWith(DialogResult.Cancel)
+        setup.btnBrowseScript.PerformClick()
+        Assert.Equal("/scripts/run.vbs", XMLReadSetting("Scripting", "ScriptFile", "", "", ""))
+        Assert.Equal("run.vbs", setup.txtScriptName.Text)
+    End Sub
+
+    <Fact>
     Public Sub SavedFormsComeBackOnStart()
         Dim f = NewButtonForm("Button2")
         f.AddButton(0, 0, "A", 40, 40, "", 1, 0, 0, "", -1)

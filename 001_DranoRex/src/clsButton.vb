@@ -23,7 +23,10 @@ Public Class clsButton
         ooo = 1
 
         ' The default of -1 leaves the button with only its normal face.
-        If _DisplaySBStatus = -1 Then Exit Sub
+        If _DisplaySBStatus = -1 Then
+            myFont.Dispose()
+            Exit Sub
+        End If
 
         Select Case _DisplaySBStatus
             ' A register value of 1 gives colour 2, and any other value gives colour 1.
@@ -232,6 +235,7 @@ Public Class clsButton
             e.Graphics.DrawEllipse(Mycircleoutline, 10, 10, 20, 20)
             e.Graphics.DrawString(Text, myFont, System.Drawing.Brushes.Black, 30, 10)
         End If
+        myFont.Dispose()
 
 
     End Sub

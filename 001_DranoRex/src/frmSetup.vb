@@ -187,6 +187,7 @@ Public Class frmSetup
             cForm.btn.DisplaySBStatus = cboSBstatus.SelectedIndex
             Try
                 cForm.btn.BackgroundImageLayout = ImageLayout.Zoom
+                If cForm.btn.BackgroundImage IsNot Nothing Then cForm.btn.BackgroundImage.Dispose()
                 cForm.btn.BackgroundImage = Image.FromFile(txtbtnPicture.Text)
             Catch ex As Exception
                 cForm.btn.BackgroundImage = Nothing
@@ -211,6 +212,7 @@ Public Class frmSetup
             cForm.Text = txtformCaption.Text
             SaveForms()
         Catch ex As Exception
+            MessageBox.Show("The forms could not be saved: " & ex.Message)
 
         End Try
     End Sub
@@ -316,7 +318,7 @@ Public Class frmSetup
 
     Private Sub Button1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim fbd As New FolderBrowserDialog
-        fbd.ShowDialog()
+        If fbd.ShowDialog() = DialogResult.Cancel Then Exit Sub
         txtCustomConfig.Text = fbd.SelectedPath
     End Sub
 
@@ -425,7 +427,7 @@ Public Class frmSetup
 
     Private Sub btnGetPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetPicture.Click
         Dim dlg As New OpenFileDialog
-        dlg.ShowDialog()
+        If dlg.ShowDialog() = DialogResult.Cancel Then Exit Sub
         txtbtnPicture.Text = dlg.FileName
         cForm.btn.DisplayPicture = dlg.FileName
         Txt_KeyUp()
@@ -434,7 +436,7 @@ Public Class frmSetup
     Private Sub btnBrowseScript_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseScript.Click
         Dim dlg As New OpenFileDialog
         dlg.Filter = "VB Script (*.vbs)|*.vbs|All files (*.*)|*.*"
-        dlg.ShowDialog()
+        If dlg.ShowDialog() = DialogResult.Cancel Then Exit Sub
         txtScriptName.Text = Path.GetFileName(dlg.FileName)
         XMLWriteSettings("Scripting", "ScriptFile", dlg.FileName, "", "")
     End Sub
@@ -456,7 +458,7 @@ Public Class frmSetup
 
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim fbd As New FolderBrowserDialog
-        fbd.ShowDialog()
+        If fbd.ShowDialog() = DialogResult.Cancel Then Exit Sub
         txtBarCodeLoc.Text = fbd.SelectedPath
     End Sub
 
