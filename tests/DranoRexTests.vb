@@ -111,6 +111,9 @@ Public Class DranoRexTests
         setup.btnRemove.PerformClick()
         Assert.Equal({"B"}, f.arrbtn.Select(Function(b) b.Text).ToArray())
         Assert.False(f.Controls.Cast(Of Control)().Any(Function(c) c.Text = "A"))
+        ' A second click, with no button selected, removes nothing.
+        setup.btnRemove.PerformClick()
+        Assert.Equal({"B"}, f.arrbtn.Select(Function(b) b.Text).ToArray())
     End Sub
 
     <Fact>

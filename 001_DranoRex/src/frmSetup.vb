@@ -166,6 +166,7 @@ Public Class frmSetup
             Dim index As Integer = cForm.btnIndex
             cForm.arrbtn.RemoveAt(index)
             cForm.btn.Dispose()
+            cForm.btnIndex = -1
         End If
     End Sub
 
