@@ -15,12 +15,12 @@ Public Class clsButton
         Dim myFont As New System.Drawing.Font("Times New Roman", 20, FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel)
         ' Stock pen shared by the library; it must not be disposed.
         Dim Mycircleoutline As System.Drawing.Pen = System.Drawing.Pens.Green
-        Dim ooo, Circlecolor As Integer
+        Dim statusOffset, Circlecolor As Integer
         ' This local hides the button's own Text property inside this method.
         Dim Text As String
         ' The offset makes status 1 to 12 pick inputs 1 to 12 and 13 to 24 pick outputs 1 to 12.
         ' For example, 5 gives Input 5 and 14 gives Output 2.
-        ooo = 1
+        statusOffset = 1
 
         ' The default of -1 leaves the button with only its normal face.
         If _DisplaySBStatus = -1 Then
@@ -30,7 +30,7 @@ Public Class clsButton
 
         Select Case _DisplaySBStatus
             ' A register value of 1 gives colour 2, and any other value gives colour 1.
-            Case 0 + ooo
+            Case 0 + statusOffset
                 If frmStartUp.SBregRead.Input_1 = 1 Then
                     Circlecolor = 2
                     Text = "Input 1"
@@ -38,7 +38,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Input 1"
                 End If
-            Case 1 + ooo
+            Case 1 + statusOffset
                 If frmStartUp.SBregRead.Input_2 = 1 Then
                     Circlecolor = 2
                     Text = "Input 2"
@@ -46,7 +46,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Input 2"
                 End If
-            Case 2 + ooo
+            Case 2 + statusOffset
                 If frmStartUp.SBregRead.Input_3 = 1 Then
                     Circlecolor = 2
                     Text = "Input 3"
@@ -54,7 +54,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Input 3"
                 End If
-            Case 3 + ooo
+            Case 3 + statusOffset
                 If frmStartUp.SBregRead.Input_4 = 1 Then
                     Circlecolor = 2
                     Text = "Input 4"
@@ -62,7 +62,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Input 4"
                 End If
-            Case 4 + ooo
+            Case 4 + statusOffset
                 If frmStartUp.SBregRead.input_5 = 1 Then
                     Circlecolor = 2
                     Text = "Input 5"
@@ -70,7 +70,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Input 5"
                 End If
-            Case 5 + ooo
+            Case 5 + statusOffset
                 If frmStartUp.SBregRead.Input_6 = 1 Then
                     Circlecolor = 2
                     Text = "Input 6"
@@ -78,7 +78,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Input 6"
                 End If
-            Case 6 + ooo
+            Case 6 + statusOffset
                 If frmStartUp.SBregRead.Input_7 = 1 Then
                     Circlecolor = 2
                     Text = "Input 7"
@@ -86,7 +86,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Input 7"
                 End If
-            Case 7 + ooo
+            Case 7 + statusOffset
                 If frmStartUp.SBregRead.Input_8 = 1 Then
                     Circlecolor = 2
                     Text = "Input 8"
@@ -94,7 +94,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Input 8"
                 End If
-            Case 8 + ooo
+            Case 8 + statusOffset
                 If frmStartUp.SBregRead.Input_9 = 1 Then
                     Circlecolor = 2
                     Text = "Input 9"
@@ -102,7 +102,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Input 9"
                 End If
-            Case 9 + ooo
+            Case 9 + statusOffset
                 If frmStartUp.SBregRead.Input_10 = 1 Then
                     Circlecolor = 2
                     Text = "Input 10"
@@ -110,7 +110,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Input 10"
                 End If
-            Case 10 + ooo
+            Case 10 + statusOffset
                 If frmStartUp.SBregRead.Input_11 = 1 Then
                     Circlecolor = 2
                     Text = "Input 11"
@@ -118,7 +118,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Input 11"
                 End If
-            Case 11 + ooo
+            Case 11 + statusOffset
                 If frmStartUp.SBregRead.Input_12 = 1 Then
                     Circlecolor = 2
                     Text = "Input 12"
@@ -126,7 +126,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Input 12"
                 End If
-            Case 12 + ooo
+            Case 12 + statusOffset
                 If frmStartUp.SBregRead.Outputs_1 = 1 Then
                     Circlecolor = 2
                     Text = "Output 1"
@@ -134,7 +134,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Output 1"
                 End If
-            Case 13 + ooo
+            Case 13 + statusOffset
                 If frmStartUp.SBregRead.Outputs_2 = 1 Then
                     Circlecolor = 2
                     Text = "Output 2"
@@ -142,7 +142,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Output 2"
                 End If
-            Case 14 + ooo
+            Case 14 + statusOffset
                 If frmStartUp.SBregRead.Outputs_3 = 1 Then
                     Circlecolor = 2
                     Text = "Output 3"
@@ -150,7 +150,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Output 3"
                 End If
-            Case 15 + ooo
+            Case 15 + statusOffset
                 If frmStartUp.SBregRead.Outputs_4 = 1 Then
                     Circlecolor = 2
                     Text = "Output 4"
@@ -158,7 +158,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Output 4"
                 End If
-            Case 16 + ooo
+            Case 16 + statusOffset
                 If frmStartUp.SBregRead.Outputs_5 = 1 Then
                     Circlecolor = 2
                     Text = "Output 5"
@@ -166,7 +166,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Output 5"
                 End If
-            Case 17 + ooo
+            Case 17 + statusOffset
                 If frmStartUp.SBregRead.Outputs_6 = 1 Then
                     Circlecolor = 2
                     Text = "Output 6"
@@ -174,7 +174,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Output 6"
                 End If
-            Case 18 + ooo
+            Case 18 + statusOffset
                 If frmStartUp.SBregRead.Outputs_7 = 1 Then
                     Circlecolor = 2
                     Text = "Output 7"
@@ -182,7 +182,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Output 7"
                 End If
-            Case 19 + ooo
+            Case 19 + statusOffset
                 If frmStartUp.SBregRead.Outputs_8 = 1 Then
                     Circlecolor = 2
                     Text = "Output 8"
@@ -190,7 +190,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Output 8"
                 End If
-            Case 20 + ooo
+            Case 20 + statusOffset
                 If frmStartUp.SBregRead.Outputs_9 = 1 Then
                     Circlecolor = 2
                     Text = "Output 9"
@@ -198,7 +198,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Output 9"
                 End If
-            Case 21 + ooo
+            Case 21 + statusOffset
                 If frmStartUp.SBregRead.Outputs_10 = 1 Then
                     Circlecolor = 2
                     Text = "Output 10"
@@ -206,7 +206,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Output 10"
                 End If
-            Case 22 + ooo
+            Case 22 + statusOffset
                 If frmStartUp.SBregRead.Outputs_11 = 1 Then
                     Circlecolor = 2
                     Text = "Output 11"
@@ -214,7 +214,7 @@ Public Class clsButton
                     Circlecolor = 1
                     Text = "Output 11"
                 End If
-            Case 23 + ooo
+            Case 23 + statusOffset
                 If frmStartUp.SBregRead.Outputs_12 = 1 Then
                     Circlecolor = 2
                     Text = "Output 12"

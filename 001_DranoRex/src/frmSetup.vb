@@ -237,7 +237,7 @@ Public Class frmSetup
         End If
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreate.Click
+    Private Sub btnCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreate.Click
         Dim fileNames As String() 'array for multi-selected file names
         Dim fileName As String
         Dim i As Integer
@@ -276,8 +276,7 @@ Public Class frmSetup
     End Sub
 
     Private Sub SetConfigFile_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim rb As New RadioButton
-        rb = CType(sender, RadioButton)
+        Dim rb As RadioButton = CType(sender, RadioButton)
         Dim ss As New Size(5, 159 - 117)
         Dim ptOpCustom As New Point(ss)
         Dim option_value As String

@@ -82,7 +82,7 @@ Public Class frmsbStartMethods
                 n = arroptDisplayM.IndexOf(sender)
                 If n = 3 Then
                     ' Display option 3 is sent as 9, not 3.
-                    sp(5) = (9).ToString
+                    sp(5) = "9"
                 Else
                     sp(5) = n.ToString
                 End If
