@@ -85,7 +85,6 @@ Imports System.Windows.Forms
         ' The selection is about to be replaced by the typed key, so its characters are removed
         ' before AllowOnce counts them.
         If textBox.SelectionLength > 0 Then
-            Dim selected As String = textBox.SelectedText
             alltext = alltext.Remove(textBox.SelectionStart, textBox.SelectionLength)
 
         End If
@@ -223,8 +222,7 @@ Private Function ValidateCharacter(ByVal c As Char, ByVal alltext As String) As 
     End Function
 
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
-        ' 770 is 0x0302, the Win32 WM_PASTE message.
-        Const WM_PASTE As Integer = 770
+        Const WM_PASTE As Integer = &H302
 
         Select Case m.Msg
             Case WM_PASTE
