@@ -5,7 +5,6 @@ Friend Class frmSurfacer
 	
 	Private Sub cmdDone_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDone.Click
         Dim result As Integer
-        Dim testString As String
 
         ' Val reads only the leading number, so blank or non-numeric text counts as 0 and skips
         ' this prompt.
@@ -18,11 +17,9 @@ Friend Class frmSurfacer
             End If
         End If
 
-        testString = MsgBox("Next you'll select a name for your flattening file and run it in preview. Are you ready?", MsgBoxStyle.YesNo, "Creat file?")
+        result = MsgBox("Next you'll select a name for your flattening file and run it in preview. Are you ready?", MsgBoxStyle.YesNo, "Creat file?")
 
-        ' MsgBox returns a MsgBoxResult; with Option Strict Off, testString holds its number as
-        ' text, so both sides compare as digits.
-        If testString = CStr(MsgBoxResult.Yes) Then
+        If result = MsgBoxResult.Yes Then
             Call getFileOpen()
 
             ' A negative CAncelled after getFileOpen means no name was chosen, and nothing is
@@ -44,13 +41,11 @@ Friend Class frmSurfacer
     End Sub
 
     Private Sub cmdInfo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdInfo.Click
-        Dim test3 As Integer
         Dim mycommand As String
 
         mycommand = PAthString & "/DranoRex 3/SBedit.EXE " & My.Application.Info.DirectoryPath & "/surfacerFAQ.txt"
 
-        ' Style 3 opens the editor maximized with focus. The returned process ID is not used.
-        test3 = Shell(mycommand, 3)
+        Shell(mycommand, AppWinStyle.MaximizedFocus)
 
     End Sub
 

@@ -142,20 +142,16 @@ catchres:
         PrintLine(1, "END ")
         PrintLine(1, "' ")
         'close the file
-        Dim FileNum() As Integer
-        ReDim FileNum(0)
-        ' FileClose takes an array of file numbers, and 1 is the number FileOpen used.
-        FileNum(0) = 1
-        FileClose(FileNum)
+        FileClose(1)
     End Sub
 
     Public Sub SendShell()
-        Dim ShellNumber As Integer, cmdLine As String
+        Dim cmdLine As String
 
         ' The program path is quoted because the folder name contains a space.
         cmdLine = Chr(34) & PAthString & "/DranoRex 3/SB3.EXE" & Chr(34) & " " & SAveTo & ",,5,,0,0"
-        ' Style 2 starts the program minimized with focus, and Wait=False returns at once.
-        ShellNumber = Shell(cmdLine, 2, False)
+        ' Wait=False returns at once.
+        Shell(cmdLine, AppWinStyle.MinimizedFocus, False)
 
     End Sub
 
@@ -164,7 +160,6 @@ catchres:
     ''' </summary>
     Public Sub CheckOverlap()
         Dim num As Single
-        Dim eval As Single
         Dim instr As String
         Dim slen As Short
         instr = frmSurfacer.txtOverlap.Text
@@ -176,14 +171,13 @@ catchres:
         End If
         ' Text that is not a number gives 0, which passes both range checks.
         num = Val(instr)
-        eval = num
-        If eval < 0 Then 'less than zero?
+        If num < 0 Then 'less than zero?
             MsgBox("The overlap value must be at least 0...setting to the default value of 10%", MsgBoxStyle.OkOnly, "Overlap Percentage error")
             frmSurfacer.txtOverlap.Text = "10"
             num = 10
             Exit Sub
         End If
-        If eval > 99 Then 'greater than 99?
+        If num > 99 Then 'greater than 99?
             MsgBox("The overlap value can't be more than 99%...setting to the default value of 10%", MsgBoxStyle.OkOnly, "Overlap Percentage error")
             frmSurfacer.txtOverlap.Text = "10"
             num = 10
