@@ -15,9 +15,8 @@ Public Class Form1
         AddHandler SbRegread.Outputs_Changed, AddressOf Output_Changed 'Use the event handler
         AddHandler SbRegread.Status_Changed, AddressOf Status_Changed 'Use the event handler
         AddHandler SbRegread.Location_Changed, AddressOf Location_changed 'Use the event handler
-        ' VB names are case-insensitive, so sbregread is the same field as SbRegread.
-        AddHandler sbregread.Analog1_Changed, AddressOf Analog1_chaged 'use the event Handler
-        AddHandler sbregread.Analog2_Changed, AddressOf Analog2_chaged 'use the event Handler
+        AddHandler SbRegread.Analog1_Changed, AddressOf Analog1_chaged 'use the event Handler
+        AddHandler SbRegread.Analog2_Changed, AddressOf Analog2_chaged 'use the event Handler
 
         SbRegread.Timer_Enable = True
 
