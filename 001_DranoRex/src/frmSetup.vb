@@ -5,7 +5,7 @@ Public Class frmSetup
     Private isLoaded As Boolean = False
 
     Private Sub frmSetup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        btnSaveButton_Click()
+        SaveConfigSettings()
     End Sub
 
     Private Sub frmSetup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -134,7 +134,7 @@ Public Class frmSetup
         txtBarCodeLoc.Text = XMLReadSetting("Barcode_Loc", "txtBarCodeLoc", Application.CommonAppDataPath, "", "")
     End Sub
 
-    Public Sub btnSaveButton_Click()
+    Public Sub SaveConfigSettings()
         Dim Op As String = "-1"
         If optProgramData.Checked = True Then
             Op = 0
@@ -304,7 +304,7 @@ Public Class frmSetup
         Console.WriteLine(XMLReadSetting("Button_Config", "Option", option_value, "", ""))
         Me.Height = GroupBox2.Top + GroupBox2.Height + 45
 
-        btnSaveButton_Click()
+        SaveConfigSettings()
 
     End Sub
 
@@ -422,7 +422,7 @@ Public Class frmSetup
     End Sub
 
     Private Sub txtCustomConfig_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCustomConfig.TextChanged
-        btnSaveButton_Click()
+        SaveConfigSettings()
     End Sub
 
     Private Sub btnGetPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetPicture.Click
@@ -442,11 +442,11 @@ Public Class frmSetup
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        btnSaveButton_Click()
+        SaveConfigSettings()
     End Sub
 
     Private Sub txtScriptName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtScriptName.TextChanged
-        btnSaveButton_Click()
+        SaveConfigSettings()
     End Sub
 
     Private Sub chkUseScript_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkUseScript.CheckedChanged
